@@ -32,7 +32,6 @@ Public Class Form1
                 Try
                     Clase = WS_WSEDIV2Control.ValidaUsuarios(Encriptado("usuario_demo", sUsuarioLocal), Encriptado("<PASSWORD>", sUsuarioLocal))
                     Mod_valmelix.PAR_ValidaUsuario = DesEncriptaClaseValidaUsuario(Clase, sUsuarioLocal)
-                    Mod_valmelix.PAR_ValidaUsuario = New WSEDIV2Control.ValidaUsuario
                     Mod_valmelix.PAR_ClsValidaUsuario = New WSEDIV2ControlEJB.ClsValidaUsuario
 
                     ' ReDim takes the upper bound, so Length - 1 gives the same element count as

@@ -1,6 +1,5 @@
 Imports MdlGeneralesEX.Generales
 Imports Infragistics.Win.UltraWinGrid
-Imports MdlGeneralesEX.MFB
 Imports MdlGeneralesEX.Extensiones
 Imports MdlGeneralesEX
 

@@ -138,7 +138,6 @@ Partial Public Class documentoCapitaniaPermisoEntrada
         Me.UltraTabControl1.TabOrientation = Infragistics.Win.UltraWinTabs.TabOrientation.LeftTop
         UltraTab2.TabPage = Me.UltraTabPageControl1
         UltraTab2.Text = "Detalle"
-        UltraTab2.Visible = False
         UltraTab4.TabPage = Me.UltraTabPageControl4
         UltraTab4.Text = "Servicios"
         UltraTab1.TabPage = Me.UltraTabPageControl3
@@ -465,7 +464,6 @@ Partial Public Class documentoCapitaniaPermisoEntrada
         '
         Me.BSPaises.DataMember = "PAISES"
         Me.BSPaises.DataSource = Me.DS_Auxiliar1
-        Me.BSPaises.Sort = "nom_pais"
         '
         'txtTipodeBuque
         '

@@ -612,6 +612,7 @@ Partial Class documentoCapitaniaPermisoEntrada
         CType(Me.DS_Auxiliar1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.gridUltimosPuertos, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BSPaises, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.BSPaises.Sort = "NOM_PAIS"
         CType(Me.txtTipodeBuque, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtBuque, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtmuelle, System.ComponentModel.ISupportInitialize).EndInit()

@@ -68,7 +68,7 @@ Partial Public Class documentoCapitaniaPermisoEntrada
                 gobjEJBDocumento.captpermisoentrada(0).cp = Me.txtCp.Text
                 gobjEJBDocumento.captpermisoentrada(0).telefono = Me.txtTelefono.Text
                 gobjEJBDocumento.captpermisoentrada(0).ciudad = Me.txtCiudad.Text
-                gobjEJBDocumento.captpermisoentrada(0).estado = Me.txtEstado.Text
+                gobjEJBDocumento.captpermisoentrada(0).estado = Me.txtEdo.Text
                 gobjEJBDocumento.captpermisoentrada(0).refNumerica = Me.txtRef.Text
                 gobjEJBDocumento.captpermisoentrada(0).refAlfanumerica = Me.txtRefAlfa.Text
                 gobjEJBDocumento.captpermisoentrada(0).importe = Me.txtImporte.Text
@@ -260,7 +260,7 @@ Partial Public Class documentoCapitaniaPermisoEntrada
             Me.txtCp.Text = gobjEJBDocumento.captpermisoentrada(0).cp
             Me.txtTelefono.Text = gobjEJBDocumento.captpermisoentrada(0).telefono
             Me.txtCiudad.Text = gobjEJBDocumento.captpermisoentrada(0).ciudad
-            Me.txtEstado.Text = gobjEJBDocumento.captpermisoentrada(0).estado
+            Me.txtEdo.Text = gobjEJBDocumento.captpermisoentrada(0).estado
             Me.txtRef.Text = gobjEJBDocumento.captpermisoentrada(0).refNumerica
             Me.txtRefAlfa.Text = gobjEJBDocumento.captpermisoentrada(0).refAlfanumerica
             Me.txtImporte.Text = gobjEJBDocumento.captpermisoentrada(0).importe

@@ -1,5 +1,4 @@
 Imports MdlGeneralesEX.mdlGenerales
-Imports MdlGeneralesEX.MFB
 Imports Infragistics
 Imports Infragistics.Win
 Imports Infragistics.shared

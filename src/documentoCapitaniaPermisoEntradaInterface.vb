@@ -73,7 +73,7 @@ Partial Public Class documentoCapitaniaPermisoEntrada
         If txtCp.Text.Trim.Length = 0 Then Me.errorProviderForm.SetError(Me.txtCp, "Verifique este campo") : iCantErrores = 1
         If txtTelefono.Text.Trim.Length = 0 Then Me.errorProviderForm.SetError(Me.txtTelefono, "Verifique este campo") : iCantErrores = 1
         If txtCiudad.Text.Trim.Length = 0 Then Me.errorProviderForm.SetError(Me.txtCiudad, "Verifique este campo") : iCantErrores = 1
-        If txtEstado.Text.Trim.Length = 0 Then Me.errorProviderForm.SetError(Me.txtEstado, "Verifique este campo") : iCantErrores = 1
+        If txtEdo.Text.Trim.Length = 0 Then Me.errorProviderForm.SetError(Me.txtEdo, "Verifique este campo") : iCantErrores = 1
         If txtRef.Text.Trim.Length = 0 Then Me.errorProviderForm.SetError(Me.txtRef, "Verifique este campo") : iCantErrores = 1
         If txtNombre.Text.Trim.Length = 0 Then Me.errorProviderForm.SetError(Me.txtNombre, "Verifique este campo") : iCantErrores = 1
         If txtEstado.Text.Trim.Length = 0 Then Me.errorProviderForm.SetError(Me.txtEstado, "Verifique este campo") : iCantErrores = 1
@@ -184,7 +184,7 @@ Partial Public Class documentoCapitaniaPermisoEntrada
             gobjEJBDocumento.captpermisoentrada(0).cp = txtCp.Text
             gobjEJBDocumento.captpermisoentrada(0).telefono = txtTelefono.Text
             gobjEJBDocumento.captpermisoentrada(0).ciudad = txtCiudad.Text
-            gobjEJBDocumento.captpermisoentrada(0).estado = txtEstado.Text
+            gobjEJBDocumento.captpermisoentrada(0).estado = txtEdo.Text
             gobjEJBDocumento.captpermisoentrada(0).refNumerica = txtRef.Text
             gobjEJBDocumento.captpermisoentrada(0).refAlfanumerica = txtRefAlfa.Text
             gobjEJBDocumento.captpermisoentrada(0).importe = txtImporte.Text
