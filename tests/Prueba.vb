@@ -130,7 +130,7 @@ Public MustInherit Class Prueba
         Escribir(grid, grid.Rows(grid.RowCount - 2).Cells("PUERTO"), puerto)
     End Sub
 
-    Private Sub Escribir(ByVal grid As DataGridView, ByVal celda As DataGridViewCell, ByVal texto As String)
+    Protected Sub Escribir(ByVal grid As DataGridView, ByVal celda As DataGridViewCell, ByVal texto As String)
         grid.CurrentCell = celda
         grid.BeginEdit(True)
         grid.EditingControl.Text = texto
