@@ -74,7 +74,7 @@ Partial Public Class documentoCapitaniaPermisoEntrada
         If txtTelefono.Text.Trim.Length = 0 Then Me.errorProviderForm.SetError(Me.txtTelefono, "Verifique este campo") : iCantErrores = 1
         If txtCiudad.Text.Trim.Length = 0 Then Me.errorProviderForm.SetError(Me.txtCiudad, "Verifique este campo") : iCantErrores = 1
         If txtEdo.Text.Trim.Length = 0 Then Me.errorProviderForm.SetError(Me.txtEdo, "Verifique este campo") : iCantErrores = 1
-        If txtRef.Text.Trim.Length = 0 Then Me.errorProviderForm.SetError(Me.txtRef, "Verifique este campo") : iCantErrores = 1
+        If txtRef.Enabled And txtRef.Text.Trim.Length = 0 Then Me.errorProviderForm.SetError(Me.txtRef, "Verifique este campo") : iCantErrores = 1
         If txtNombre.Text.Trim.Length = 0 Then Me.errorProviderForm.SetError(Me.txtNombre, "Verifique este campo") : iCantErrores = 1
         If txtEstado.Text.Trim.Length = 0 Then Me.errorProviderForm.SetError(Me.txtEstado, "Verifique este campo") : iCantErrores = 1
 

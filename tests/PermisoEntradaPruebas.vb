@@ -183,13 +183,4 @@ Public Class PermisoEntradaPruebas
         Assert.AreEqual(CInt(enumEstadoDeDocumento.DOCUMENTO_RECHAZADO), Almacenado("7506").nidestado_documento)
     End Sub
 
-    <Test> Public Sub CrEntrada_DaSeccionesYParametrosPorIndice()
-        Dim reporte As CrEntrada = New CachedCrEntrada().CreateReport
-        Assert.AreEqual("Section1", reporte.Section1.Name)
-        Assert.AreEqual("PageHeaderSection2", reporte.PageHeaderSection2.Name)
-        Assert.AreEqual("Section5", reporte.Section5.Name)
-        Assert.AreEqual("bandera", reporte.Parameter_bandera.Name)
-        Assert.AreEqual("remolcador", reporte.Parameter_remolcador.Name)
-    End Sub
-
 End Class

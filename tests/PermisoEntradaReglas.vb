@@ -7,12 +7,13 @@ Public Class PermisoEntradaReglas
         Pulsar(f.BarraSuperior1.tlbarBtnNuevo)
         Pulsar(f.BarraSuperior1.tlbarBtnGrabar)
         CollectionAssert.Contains(Mensajes, "Debe llenar todos los campos ")
-        For Each campo As Control In {f.txtCapitan, f.txtBuque, f.txtTRB, f.txtnivelproteccion, f.txtEdo, f.txtRef}
+        For Each campo As Control In {f.txtCapitan, f.txtBuque, f.txtTRB, f.txtnivelproteccion, f.txtEdo}
             Assert.AreEqual("Verifique este campo", f.errorProviderForm.GetError(campo), campo.Name)
         Next
         Assert.AreEqual("Se debe agregar almenos un archivo", f.errorProviderForm.GetError(f.UcArchivos1))
         Assert.AreEqual("Seleccionar lo ultimos puertos", f.errorProviderForm.GetError(f.gridUltimosPuertos))
         Assert.AreEqual("", f.errorProviderForm.GetError(f.txtEstado))
+        Assert.AreEqual("", f.errorProviderForm.GetError(f.txtRef))
         Dim grid As DataGridView = f.gridUltimosPuertos
         Escribir(grid, grid.Rows(grid.NewRowIndex).Cells("FECHA"), "05/03/2024")
         Pulsar(f.BarraSuperior1.tlbarBtnGrabar)
@@ -35,6 +36,11 @@ Public Class PermisoEntradaReglas
         PAR_ValidaUsuario.nidempresa = "10"
         Dim api = Abrir(Inicio.Button2)
         Assert.IsTrue(api.txtRef.Enabled)
+        Dim guardado = File.ReadAllText(Path.Combine(Datos, "documentos", "7506.xml"))
+        Pulsar(api.BarraSuperior1.tlbarBtnGrabar)
+        Assert.AreEqual("Verifique este campo", api.errorProviderForm.GetError(api.txtRef))
+        CollectionAssert.Contains(Mensajes, "Debe llenar todos los campos ")
+        Assert.AreEqual(guardado, File.ReadAllText(Path.Combine(Datos, "documentos", "7506.xml")))
         api.Close()
         WS_WSEDIV2ControlEJB.DocumentoCambiaEstado("7506", enumEstadoDeDocumento.APROBADO, "640")
         Dim aprobado As New documentoCapitaniaPermisoEntrada

@@ -108,7 +108,6 @@ Public MustInherit Class Prueba
         f.txtTelefono.Text = "3143320000"
         f.txtCiudad.Text = "MANZANILLO"
         f.txtEdo.Text = "COLIMA"
-        f.txtRef.Text = "778899"
         f.txtNombre.Text = "PAGO DE DERECHOS"
         ArchivoElegido = Archivo("pago.txt", "Recibo 778899")
         Clic(f.btnbuscararchivo)
