@@ -82,6 +82,17 @@ Namespace Infragistics.Win.UltraWinEditors
             End Set
         End Property
 
+        ''' <summary>Ignores a typed character that can't be part of the number: it takes digits, one decimal separator and a minus sign at the start.</summary>
+        Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
+            Dim format = CultureInfo.CurrentCulture.NumberFormat
+            Dim typed = e.KeyChar.ToString
+            Dim kept = Text.Remove(SelectionStart, SelectionLength)
+            e.Handled = Not (Char.IsControl(e.KeyChar) OrElse "0123456789".Contains(typed) _
+                OrElse (typed = format.NumberDecimalSeparator AndAlso Not kept.Contains(typed)) _
+                OrElse (typed = format.NegativeSign AndAlso SelectionStart = 0 AndAlso Not kept.StartsWith(typed)))
+            MyBase.OnKeyPress(e)
+        End Sub
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
