@@ -11,7 +11,7 @@ Public Class Form1
     ''' <summary>
     ''' Signs in the demo user, copies the decrypted roles and permissions into Mod_valmelix and
     ''' sets a session flag for each role found. Any exception reaching the outer Catch is
-    ''' swallowed, and every step after it is left undone.
+    ''' shown to the user, and every step after it is left undone.
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim Clase As WSEDIV2Control.ValidaUsuario
@@ -27,7 +27,7 @@ Public Class Form1
 
             Clase = Nothing
             ' This loop makes exactly one pass. An exception inside it sets Clase to Nothing and
-            ' the loop ends without another attempt.
+            ' goes on to the outer Catch, which reports it.
             For n As Integer = 1 To 1
                 Try
                     Clase = WS_WSEDIV2Control.ValidaUsuarios(Encriptado("usuario_demo", sUsuarioLocal), Encriptado("<PASSWORD>", sUsuarioLocal))
@@ -64,11 +64,11 @@ Public Class Form1
                     Mod_valmelix.PAR_ValidaUsuario.usuario = Mod_valmelix.PAR_ValidaUsuario.usuario
 
 
-                    ReDim Mod_valmelix.PAR_ValidaUsuario.usuarioPermisos(Mod_valmelix.PAR_ValidaUsuario.usuarioPermisos.Length - 1)
-                    For i As Integer = 0 To Mod_valmelix.PAR_ValidaUsuario.DUsuarioRol.Length - 1
+                    ReDim Mod_valmelix.PAR_ValidaUsuario.usuarioPermisos(Clase.usuarioPermisos.Length - 1)
+                    For i As Integer = 0 To Mod_valmelix.PAR_ValidaUsuario.usuarioPermisos.Length - 1
                         Mod_valmelix.PAR_ValidaUsuario.usuarioPermisos(i) = New WSEDIV2Control.UsuarioRol
-                        Mod_valmelix.PAR_ValidaUsuario.usuarioPermisos(i).nidpermisos = DesEncriptado(Mod_valmelix.PAR_ValidaUsuario.usuarioPermisos(i).nidpermisos, "")
-                        Mod_valmelix.PAR_ValidaUsuario.usuarioPermisos(i).nidusuarios = DesEncriptado(Mod_valmelix.PAR_ValidaUsuario.usuarioPermisos(i).nidusuarios, "")
+                        Mod_valmelix.PAR_ValidaUsuario.usuarioPermisos(i).nidpermisos = DesEncriptado(Clase.usuarioPermisos(i).nidpermisos, "")
+                        Mod_valmelix.PAR_ValidaUsuario.usuarioPermisos(i).nidusuarios = DesEncriptado(Clase.usuarioPermisos(i).nidusuarios, "")
                     Next
 
 
@@ -87,6 +87,7 @@ Public Class Form1
 
                 Catch ex As Exception
                     Clase = Nothing
+                    Throw
                 End Try
             Next
 
@@ -111,9 +112,8 @@ Public Class Form1
             TotalArray = Mod_valmelix.PAR_ValidaUsuario.DEmpresaRol.Length - 1
             Contador = 0
 
-            ' The body runs before the test, so at least one role is needed; with an empty array,
-            ' index 0 throws and the outer Catch ends the load with the later steps skipped.
-            Do
+            ' The test runs before the body, so an empty array sets no flag.
+            Do Until TotalArray < Contador
                 ' String.Equals is ordinal, so Option Compare Text has no effect here. Only the
                 ' exact text matches, and flags are only ever set to "1", never cleared, so
                 ' several roles can set several flags.
@@ -146,12 +146,11 @@ Public Class Form1
                 End If
 
                 Contador = Contador + 1
-            Loop Until TotalArray < Contador
+            Loop
 
             ' Rows.Find returns Nothing when no row has this key.
-            drLocal = lDs_configuracionLocal.Tables("empresas").Rows.Find(Mod_valmelix.PAR_DatosUsuario.nidempresa)
             Try
-
+                drLocal = lDs_configuracionLocal.Tables("empresas").Rows.Find(Mod_valmelix.PAR_DatosUsuario.nidempresa)
             Catch ex As Exception
                 MsgBox("Archivos de Configuración dañado o no se encuentra")
 
@@ -171,7 +170,7 @@ Public Class Form1
             Mod_valmelix.PAR_ValidaUsuario.DUsuarioRol = Mod_valmelix.PAR_ValidaUsuario.DUsuarioRol
 
         Catch ex As Exception
-
+            MsgBox("No se pudo iniciar la sesión: " & ex.Message)
         End Try
     End Sub
 

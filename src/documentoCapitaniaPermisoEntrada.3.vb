@@ -100,8 +100,7 @@ Partial Public Class documentoCapitaniaPermisoEntrada
               gobjEJBDocumento.usuario_Solicitante.apellido_Materno
 
             ' This assumes documentoAduanaMultiple has at least one element. If it is empty or
-            ' Nothing, the outer Catch swallows the error and the rest of this method is skipped
-            ' without a message.
+            ' Nothing, the outer Catch shows the error and the rest of this method is skipped.
             txtFechaEntrada.Value = gobjEJBDocumento.documentoAduanaMultiple(0).finicioOperacion
 
             Try
@@ -123,7 +122,7 @@ Partial Public Class documentoCapitaniaPermisoEntrada
             End Try
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -216,11 +215,11 @@ Partial Public Class documentoCapitaniaPermisoEntrada
     End Sub
 
     Public Sub Nuevo()
-        ' The current document is replaced before the permission check, so even a denied user is
-        ' left with an empty document object.
-        gobjEJBDocumento = New MdlGeneralesEX.WSEDIV2ControlEJB.ClsDocumento
+        ' The current document is replaced only after the permission check, so a denied user
+        ' keeps the document on screen.
         Dim blnResultado As Boolean = True
         If mdlGenerales.validaPermisoDeCreacion(30) Then
+            gobjEJBDocumento = New MdlGeneralesEX.WSEDIV2ControlEJB.ClsDocumento
             ' The new document takes the user's company before habilitarDeshabilitarCaptura runs.
             ' That method compares the two, so capture is enabled.
             gobjEJBDocumento.nidempresa = PAR_ValidaUsuario.nidempresa

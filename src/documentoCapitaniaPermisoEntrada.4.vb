@@ -166,6 +166,7 @@ Partial Public Class documentoCapitaniaPermisoEntrada
 
             CrearDocumento = bContinuar
         Catch ex As Exception
+            MsgBox(ex.Message)
             CrearDocumento = False
         End Try
     End Function

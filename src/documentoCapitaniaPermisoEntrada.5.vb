@@ -99,7 +99,7 @@ Partial Public Class documentoCapitaniaPermisoEntrada
 
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub

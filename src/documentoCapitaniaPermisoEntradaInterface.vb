@@ -265,7 +265,7 @@ Partial Public Class documentoCapitaniaPermisoEntrada
     Private Function validaExistenciaDeDocumento() As Boolean
         validaExistenciaDeDocumento = True
 
-        If Not gobjEJBDocumento.nid = "" And gobjEJBDocumento.nid = "" Then
+        If gobjEJBDocumento.nid = "" Then
             validaExistenciaDeDocumento = False
         End If
     End Function

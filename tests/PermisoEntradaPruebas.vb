@@ -8,6 +8,11 @@ Public Class PermisoEntradaPruebas
         Assert.AreEqual("1", PAR_TRA)
         Assert.AreEqual("1", PAR_NAV)
         Assert.IsNotEmpty(PAR_ValidaUsuario.NEmpresa)
+        CollectionAssert.AreEqual({"1", "11"}, PAR_ValidaUsuario.usuarioPermisos.Select(Function(p) p.nidpermisos))
+        File.Delete(Path.Combine(Datos, "usuarios.xml"))
+        Call New Form1().Show()
+        Application.DoEvents()
+        Assert.IsTrue(Mensajes.Exists(Function(m) m.StartsWith("No se pudo iniciar la sesión: ") And m.Contains("usuarios.xml")))
     End Sub
 
     <Test> Public Sub Grabar_AbreUnFormularioQueNuevoDejaEnCaptura()
