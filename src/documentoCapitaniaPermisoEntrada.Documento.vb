@@ -22,7 +22,7 @@ Partial Public Class documentoCapitaniaPermisoEntrada
         Try
             Dim sError As String = ""
             Dim Patron As Integer = 0
-            Dim Terminal As Integer = 0
+            Dim Indice As Integer = 0
             ' gTipoDocumento is set in the Load handler. The document fields must be filled before
             ' the code and the nid are requested below.
             gobjEJBDocumento.tipodocumento = gTipoDocumento
@@ -91,19 +91,19 @@ Partial Public Class documentoCapitaniaPermisoEntrada
                 objBuque.nid = txtBuque.Value
                 gobjEJBDocumento.captpermisoentrada(0).buque = objBuque
 
-                Dim mivar As Integer = Me.gridUltimosPuertos.Rows.Count
+                Dim cantidad As Integer = Me.gridUltimosPuertos.Rows.Count
                 Dim x As Integer
                 ' With no rows in the grid this declares an array of upper bound -1, which is
                 ' empty, so the loop is skipped and an empty port list is sent. obtenerDocumento
                 ' reads that list back through its Length.
-                Dim ClsCaptUltimosPuertos(Me.gridUltimosPuertos.Rows.Count - 1) As WSEDIV2ControlEJB.ClsCaptUltimosPuertos
-                For x = 0 To mivar - 1
-                    ClsCaptUltimosPuertos(x) = New WSEDIV2ControlEJB.ClsCaptUltimosPuertos
-                    ClsCaptUltimosPuertos(x).nidpuerto = Me.gridUltimosPuertos.Rows(x).Cells("NIDPUERTO").Value.ToString
-                    ClsCaptUltimosPuertos(x).nombrepuerto = Me.gridUltimosPuertos.Rows(x).Cells("PUERTO").Text.ToString
-                    ClsCaptUltimosPuertos(x).fecha = Format(Convert.ToDateTime(Me.gridUltimosPuertos.Rows(x).Cells("FECHA").Value), "yyyy-MM-dd HH:mm:ss")
+                Dim objPuertos(Me.gridUltimosPuertos.Rows.Count - 1) As WSEDIV2ControlEJB.ClsCaptUltimosPuertos
+                For x = 0 To cantidad - 1
+                    objPuertos(x) = New WSEDIV2ControlEJB.ClsCaptUltimosPuertos
+                    objPuertos(x).nidpuerto = Me.gridUltimosPuertos.Rows(x).Cells("NIDPUERTO").Value.ToString
+                    objPuertos(x).nombrepuerto = Me.gridUltimosPuertos.Rows(x).Cells("PUERTO").Text.ToString
+                    objPuertos(x).fecha = Format(Convert.ToDateTime(Me.gridUltimosPuertos.Rows(x).Cells("FECHA").Value), "yyyy-MM-dd HH:mm:ss")
                 Next
-                gobjEJBDocumento.captpermisoentrada(0).captUltimosPuertos = ClsCaptUltimosPuertos
+                gobjEJBDocumento.captpermisoentrada(0).captUltimosPuertos = objPuertos
 
                 gobjEJBDocumento.captpermisoentrada(0).anoconstruccion = txtaño.Value
                 gobjEJBDocumento.captpermisoentrada(0).arqueobruto = txtarqueo.Value
@@ -147,9 +147,9 @@ Partial Public Class documentoCapitaniaPermisoEntrada
                 If Me.UcArchivos1.Cuantos > 0 Then
                     ' Attachments are stored only after the permit has been sent. Each file's
                     ' Descripcion is passed as both the name and the description.
-                    Terminal = 0
-                    For Terminal = 0 To Me.UcArchivos1.Cuantos - 1
-                        almacenarArchivo(Me.UcArchivos1.Descripcion(Terminal), "N", Me.UcArchivos1.Descripcion(Terminal))
+                    Indice = 0
+                    For Indice = 0 To Me.UcArchivos1.Cuantos - 1
+                        almacenarArchivo(Me.UcArchivos1.Descripcion(Indice), "N", Me.UcArchivos1.Descripcion(Indice))
                     Next
                 End If
 
@@ -303,18 +303,18 @@ Partial Public Class documentoCapitaniaPermisoEntrada
     ''' <summary>
     ''' Closing refreshes the parent's list so a new or changed permit shows up there.
     ''' </summary>
-    Private Sub documentoAduanaMultTraspaleo_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub documentoCapitaniaPermisoEntrada_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         If Not objParent Is Nothing Then
             objParent.ejecutarConsulta()
         End If
     End Sub
-    Private Sub documentoAduanaMultTraspaleo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub documentoCapitaniaPermisoEntrada_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' CrearDocumento copies this value into the document type.
         gTipoDocumento = 30
 
     End Sub
 
-    Private Sub buscaPatente_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buscaViaje.Click
+    Private Sub buscaViaje_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buscaViaje.Click
         Dim objBusca = New Dialog1
         Dim Datos = objBusca.ShowDialog()
         ' Nothing means the dialog was closed without choosing a voyage, and the fields are left
@@ -361,7 +361,7 @@ Partial Public Class documentoCapitaniaPermisoEntrada
     ''' <summary>
     ''' The vessel can be typed only while no voyage is chosen, because a voyage fixes the vessel.
     ''' </summary>
-    Private Sub txtVID_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtViaje.ValueChanged
+    Private Sub txtViaje_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtViaje.ValueChanged
         If Me.txtViaje.Text = "" Then
             Me.txtBuque.ReadOnly = False
         Else

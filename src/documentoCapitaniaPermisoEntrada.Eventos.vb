@@ -87,7 +87,7 @@ Partial Public Class documentoCapitaniaPermisoEntrada
     ''' Opens the attached file only when txtArchivo holds a path. The mode is "L" unless the
     ''' document's nidestado_documento is 4, in which case it is "E".
     ''' </summary>
-    Private Sub UltraButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnverpago.Click
+    Private Sub btnverpago_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnverpago.Click
         Dim modoAbrir As String = "L"
         Try
             If txtArchivo.Text.Length > 0 Then
