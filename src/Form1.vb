@@ -18,8 +18,6 @@ Public Class Form1
         Dim TotalArray As Decimal = 0
         Dim Contador As Decimal = 0
         Dim lDs_configuracionLocal As New DS_configuracionLocal
-        Dim lDs_configuracion As New DS_configuracion
-        Dim encoding As New System.Text.ASCIIEncoding()
         Dim drLocal As DataRow = Nothing
         Dim sUsuarioLocal As String = ""
 
@@ -57,11 +55,6 @@ Public Class Form1
                         Mod_valmelix.PAR_ValidaUsuario.pass = Mod_valmelix.PAR_ValidaUsuario.pass.Clone
                     End If
 
-                    Mod_valmelix.PAR_ValidaUsuario.patente = Mod_valmelix.PAR_ValidaUsuario.patente
-                    Mod_valmelix.PAR_ValidaUsuario.recinto = Mod_valmelix.PAR_ValidaUsuario.recinto
-                    Mod_valmelix.PAR_ValidaUsuario.sip_maniobrista = Mod_valmelix.PAR_ValidaUsuario.sip_maniobrista
-                    Mod_valmelix.PAR_ValidaUsuario.sip_naviera = Mod_valmelix.PAR_ValidaUsuario.sip_naviera
-                    Mod_valmelix.PAR_ValidaUsuario.usuario = Mod_valmelix.PAR_ValidaUsuario.usuario
 
 
                     ReDim Mod_valmelix.PAR_ValidaUsuario.usuarioPermisos(Clase.usuarioPermisos.Length - 1)
@@ -75,11 +68,7 @@ Public Class Form1
                     Mod_valmelix.PAR_ClsValidaUsuario.nidempresa = Mod_valmelix.PAR_ValidaUsuario.nidempresa
                     Mod_valmelix.PAR_ClsValidaUsuario.nidusuario = Mod_valmelix.PAR_ValidaUsuario.nidusuario
                     Mod_valmelix.PAR_ClsValidaUsuario.NEmpresa = Mod_valmelix.PAR_ValidaUsuario.NEmpresa
-                    Mod_valmelix.PAR_ClsValidaUsuario.nidempresa = Mod_valmelix.PAR_ValidaUsuario.nidempresa
-                    Mod_valmelix.PAR_ClsValidaUsuario.nidusuario = Mod_valmelix.PAR_ValidaUsuario.nidusuario
                     Mod_valmelix.PAR_ClsValidaUsuario.NUsuario = Mod_valmelix.PAR_ValidaUsuario.NUsuario
-                    Mod_valmelix.PAR_ClsValidaUsuario.nidempresa = Mod_valmelix.PAR_ValidaUsuario.nidempresa
-                    Mod_valmelix.PAR_ClsValidaUsuario.nidusuario = Mod_valmelix.PAR_ValidaUsuario.nidusuario
 
                     If Not Clase Is Nothing Then
                         Exit For
@@ -158,16 +147,12 @@ Public Class Form1
 
 
             lDs_configuracionLocal = Nothing
-            lDs_configuracion = Nothing
 
 
             ' These are set after the role loop and after the values read into Mod_valmelix above.
             Mod_valmelix.PAR_ValidaUsuario.nidusuario = 640
             Mod_valmelix.PAR_ValidaUsuario.nidempresa = 208
             Mod_valmelix.PAR_ValidaUsuario.patente = ""
-
-            Mod_valmelix.PAR_ValidaUsuario.DEmpresaRol = Mod_valmelix.PAR_ValidaUsuario.DEmpresaRol
-            Mod_valmelix.PAR_ValidaUsuario.DUsuarioRol = Mod_valmelix.PAR_ValidaUsuario.DUsuarioRol
 
         Catch ex As Exception
             MsgBox("No se pudo iniciar la sesión: " & ex.Message)

@@ -15,8 +15,6 @@ Partial Public Class documentoCapitaniaPermisoEntrada
      Optional ByVal penumAccionInicialDeDocumento As MdlGeneralesEX.mdlGenerales.enumAccionesDeDocumento = MdlGeneralesEX.mdlGenerales.enumAccionesDeDocumento.SOLO_MOSTRAR)
 
 
-        Dim blnResultado As Boolean = False
-
         PAR_ControlMensajes = New MdlGeneralesEX.clControlMensajes
         PAR_ControlMensajes = PAR_ControlMensajes.ActualizaControlMensajes()
 
@@ -167,7 +165,6 @@ Partial Public Class documentoCapitaniaPermisoEntrada
         gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.DOCUMENTO_RECHAZADO Or _
         gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.REPORTES_EN_MODIFICACION Then
 
-            Dim blnHabilitaControles As Boolean = True
             'Validar si es aprobado se habilita impresion
             If gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.APROBADO And PAR_ValidaUsuario.nidempresa.Equals("10") Then
                 BarraSuperior1.tlbarBtnImpresion.Enabled = True
@@ -182,7 +179,6 @@ Partial Public Class documentoCapitaniaPermisoEntrada
 
 
         ElseIf gEstadoDocumentoActual = mdlGenerales.enumEstadoDeDocumento.REPORTES_EN_MODIFICACION And mdlGenerales.tieneElRolUsuario(pTipoRolDocumento).Equals(PAR_ControlMensajes.RespuestaCorrecta) Then
-            Dim noTieneUnTipoDeDocumento As Boolean = (gTipoDocumento = 11 Or gTipoDocumento = 12 Or gTipoDocumento = 16)
 
 
         End If
@@ -217,7 +213,6 @@ Partial Public Class documentoCapitaniaPermisoEntrada
     Public Sub Nuevo()
         ' The current document is replaced only after the permission check, so a denied user
         ' keeps the document on screen.
-        Dim blnResultado As Boolean = True
         If mdlGenerales.validaPermisoDeCreacion(30) Then
             gobjEJBDocumento = New MdlGeneralesEX.WSEDIV2ControlEJB.ClsDocumento
             ' The new document takes the user's company before habilitarDeshabilitarCaptura runs.
@@ -238,10 +233,8 @@ Partial Public Class documentoCapitaniaPermisoEntrada
             habilitarDeshabilitarCaptura()
             habilitaBotonesPorEstado(gEstadoDocumentoActual, pTipoRolDocumento, gTipoDocumento, gobjEJBDocumento)
             buscaViaje.Enabled = True
-            blnResultado = True
         Else
             MsgBox("El Documento no debe ser creado por miembros de API")
-            blnResultado = False
         End If
         ' Controls are bound whether or not creation was allowed.
         EnlazarControles()
@@ -327,8 +320,6 @@ Partial Public Class documentoCapitaniaPermisoEntrada
     End Sub
 
     Public Sub imprimirDocumento()
-        Dim pasoVB6 As Boolean = False
-        Dim buffer As Byte() = Nothing
         Try
             Dim imprimir As New MdlGeneralesEX.FormaDeImpresion
             Dim Dcaptura As New CrEntrada

@@ -20,8 +20,6 @@ Partial Public Class documentoCapitaniaPermisoEntrada
     Private Function CrearDocumento() As Boolean
         Dim bContinuar As Boolean = False
         Try
-            Dim sError As String = ""
-            Dim Patron As Integer = 0
             Dim Indice As Integer = 0
             ' gTipoDocumento is set in the Load handler. The document fields must be filled before
             ' the code and the nid are requested below.
@@ -125,29 +123,22 @@ Partial Public Class documentoCapitaniaPermisoEntrada
 
                 'Creando Cifrado
                 Dim objCifrado As New WSEDIV2ControlEJB.ClsCifrado
-                Dim DatosCadena As String = ""
-                Dim objAutentificacion = New WSEDIV2ControlEJB.ClsValidaUsuario
-                objAutentificacion.nidusuario = PAR_ValidaUsuario.nidusuario
-                objAutentificacion.nidempresa = PAR_ValidaUsuario.nidempresa
-                DatosCadena = gobjEJBDocumento.nid.ToString
                 ' The key is the document nid encrypted with CifradoDocumento. Reloading encrypts
                 ' the nid with CifradoDocumentoPlaneacion instead, so the two keys are not
                 ' interchangeable.
-                objCifrado.PCifrado = Encriptado(PAR_ControlMensajes.CifradoDocumento, DatosCadena)
+                objCifrado.PCifrado = Encriptado(PAR_ControlMensajes.CifradoDocumento, gobjEJBDocumento.nid)
 
-                Dim res As String
                 ' The shared credential object is refreshed from the current user before every
                 ' service call that passes it.
                 PAR_ClsValidaUsuario.nidempresa = PAR_ValidaUsuario.nidempresa
                 PAR_ClsValidaUsuario.nidusuario = PAR_ValidaUsuario.nidusuario
-                res = WS_WSEDIV2ControlEJB.captPermisoEntradaDocumento(gobjEJBDocumento.captpermisoentrada(0), "I", PAR_ClsValidaUsuario, objCifrado)
+                WS_WSEDIV2ControlEJB.captPermisoEntradaDocumento(gobjEJBDocumento.captpermisoentrada(0), "I", PAR_ClsValidaUsuario, objCifrado)
                 'FIN CRIPTOGRAFIA
 
                 'Agrega Archivos
                 If Me.UcArchivos1.Cuantos > 0 Then
                     ' Attachments are stored only after the permit has been sent. Each file's
                     ' Descripcion is passed as both the name and the description.
-                    Indice = 0
                     For Indice = 0 To Me.UcArchivos1.Cuantos - 1
                         almacenarArchivo(Me.UcArchivos1.Descripcion(Indice), "N", Me.UcArchivos1.Descripcion(Indice))
                     Next
@@ -206,7 +197,6 @@ Partial Public Class documentoCapitaniaPermisoEntrada
 
     End Sub
     Public Sub obtenerDocumento(ByVal nid As Integer)
-        Dim objAutentificacion = New WSEDIV2ControlEJB.ClsValidaUsuario
         Dim objCifrado = New WSEDIV2ControlEJB.ClsCifrado
         Try
             ' Controls are cleared and the catalogs bound before any Value is set, so each combo
@@ -214,7 +204,6 @@ Partial Public Class documentoCapitaniaPermisoEntrada
             MdlGeneralesEX.mdlGenerales.limpiarControles(Me)
             enlazarControles()
             objCifrado.PCifrado = Encriptado(PAR_ControlMensajes.CifradoDocumentoPlaneacion, nid)
-            Dim objEJBAduana As New WSEDIV2ControlEJB.AduanaMultipleDocumento
             PAR_ClsValidaUsuario.nidempresa = PAR_ValidaUsuario.nidempresa
             PAR_ClsValidaUsuario.nidusuario = PAR_ValidaUsuario.nidusuario
             ' The whole document is replaced by the service's copy. Every later read uses element
@@ -231,7 +220,6 @@ Partial Public Class documentoCapitaniaPermisoEntrada
             If Not (gobjEJBDocumento.captpermisoentrada(0).viaje Is Nothing) Then
                 Me.txtViaje.Value = gobjEJBDocumento.captpermisoentrada(0).viaje.vid
             End If
-            Dim buqNombre As String = gobjEJBDocumento.captpermisoentrada(0).buque.nombre
             Me.txtBuque.Value = gobjEJBDocumento.captpermisoentrada(0).buque.nid
             Me.txtCapitan.Text = gobjEJBDocumento.captpermisoentrada(0).capitan
 
@@ -270,7 +258,7 @@ Partial Public Class documentoCapitaniaPermisoEntrada
             'SE AGREGAN LOS ULTIMOS PUERTOS
             Dim Bucle As Integer = 0
             Dim nfilas As Integer
-            nfilas = CType(gobjEJBDocumento.captpermisoentrada(0).captUltimosPuertos.Length, Integer)
+            nfilas = gobjEJBDocumento.captpermisoentrada(0).captUltimosPuertos.Length
             ' The previous grid rows are removed so reloading does not append to them.
             DS_Auxiliar1.ULTIMOSPUERTOS.Clear()
             For Bucle = 0 To nfilas - 1

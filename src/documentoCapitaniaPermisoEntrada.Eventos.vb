@@ -72,7 +72,6 @@ Partial Public Class documentoCapitaniaPermisoEntrada
     ''' Nothing value leaves NIDPUERTO as it was.
     ''' </summary>
     Private Sub gridUltimosPuertos_AfterCellUpdate(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.CellEventArgs) Handles gridUltimosPuertos.AfterCellUpdate
-        Dim nombrePuerto As String = ""
         If e.Cell.Column.Header.Caption.Equals("PUERTO") Then
             If Not e.Cell.Value Is Nothing Then
                 ' The write goes to the grid's ActiveRow, not e.Cell.Row, so it relies on the

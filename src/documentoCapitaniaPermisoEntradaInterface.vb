@@ -108,32 +108,29 @@ Partial Public Class documentoCapitaniaPermisoEntrada
     ''' an error while filling fields makes it return False.
     ''' </summary>
     Private Function actualizacionDeDocumento() As Boolean Implements MFB.actualizacionDeDocumento
-        Dim bandera As Boolean = False
         Dim Indice As Integer
-        Dim NombreDeArchivo As String = ""
-        Dim rutaArchivoEnUso As String = ""
         Try
             'Criterio
             gobjEJBDocumento.captpermisoentrada(0).armador = txtArmador.Text
             gobjEJBDocumento.captpermisoentrada(0).bandera = txtBandera.Text
-            gobjEJBDocumento.captpermisoentrada(0).caladopopa = CStr(txtcaladopopa.Value)
-            gobjEJBDocumento.captpermisoentrada(0).caladoproa = CStr(txtcaladoproa.Value)
+            gobjEJBDocumento.captpermisoentrada(0).caladopopa = txtcaladopopa.Value
+            gobjEJBDocumento.captpermisoentrada(0).caladoproa = txtcaladoproa.Value
             gobjEJBDocumento.captpermisoentrada(0).capitan = txtCapitan.Text
             gobjEJBDocumento.captpermisoentrada(0).colorcasco = txtColor.Text
             gobjEJBDocumento.captpermisoentrada(0).descripcion = txtDesc.Text
-            gobjEJBDocumento.captpermisoentrada(0).eslora = CStr(txtEslora.Value)
+            gobjEJBDocumento.captpermisoentrada(0).eslora = txtEslora.Value
             ' The date pattern uses a 24-hour clock with seconds, the same as the dates of the
             ' last ports below.
             gobjEJBDocumento.captpermisoentrada(0).eta = Format(txtETA.Value, "yyyy-MM-dd HH:mm:ss")
             gobjEJBDocumento.captpermisoentrada(0).etf = Format(txtETF.Value, "yyyy-MM-dd HH:mm:ss")
-            gobjEJBDocumento.captpermisoentrada(0).imo = CStr(txtIMO.Value)
-            gobjEJBDocumento.captpermisoentrada(0).manga = CStr(txtManga.Value)
+            gobjEJBDocumento.captpermisoentrada(0).imo = txtIMO.Value
+            gobjEJBDocumento.captpermisoentrada(0).manga = txtManga.Value
             gobjEJBDocumento.captpermisoentrada(0).muelle = txtmuelle.Text
             gobjEJBDocumento.captpermisoentrada(0).naviera = txtNaviera.Text
-            gobjEJBDocumento.captpermisoentrada(0).toneladasbrutas = CStr(txtTRB.Value)
-            gobjEJBDocumento.captpermisoentrada(0).toneladasnetas = CStr(txtTRN.Value)
+            gobjEJBDocumento.captpermisoentrada(0).toneladasbrutas = txtTRB.Value
+            gobjEJBDocumento.captpermisoentrada(0).toneladasnetas = txtTRN.Value
             ' The tug is sent as the combo's Value, not its displayed text.
-            gobjEJBDocumento.captpermisoentrada(0).nidremolcador = CStr(txtRemolcadores.Value)
+            gobjEJBDocumento.captpermisoentrada(0).nidremolcador = txtRemolcadores.Value
 
             Dim mRegViaje As New ClsViajes
             ' With an empty voyage field, the viaje already on the permit is left as it was
@@ -163,19 +160,19 @@ Partial Public Class documentoCapitaniaPermisoEntrada
             Next
             gobjEJBDocumento.captpermisoentrada(0).captUltimosPuertos = mRegPuertos
             'Criterio AnexoB
-            gobjEJBDocumento.captpermisoentrada(0).anoconstruccion = CStr(txtaño.Value)
-            gobjEJBDocumento.captpermisoentrada(0).arqueobruto = CStr(txtarqueo.Value)
-            gobjEJBDocumento.captpermisoentrada(0).certsegint = CStr(txtcertseg.Value)
-            gobjEJBDocumento.captpermisoentrada(0).nivelproteccion = CStr(txtnivelproteccion.Text)
-            gobjEJBDocumento.captpermisoentrada(0).pesomuerto = CStr(txtPesomuerto.Value)
-            gobjEJBDocumento.captpermisoentrada(0).registrosinoptico = CStr(txtregistrosinoptico.Value)
+            gobjEJBDocumento.captpermisoentrada(0).anoconstruccion = txtaño.Value
+            gobjEJBDocumento.captpermisoentrada(0).arqueobruto = txtarqueo.Value
+            gobjEJBDocumento.captpermisoentrada(0).certsegint = txtcertseg.Value
+            gobjEJBDocumento.captpermisoentrada(0).nivelproteccion = txtnivelproteccion.Text
+            gobjEJBDocumento.captpermisoentrada(0).pesomuerto = txtPesomuerto.Value
+            gobjEJBDocumento.captpermisoentrada(0).registrosinoptico = txtregistrosinoptico.Value
 
             ' Port of registry and ship type are sent as the combos' Value, while the ship type's
             ' descripcion keeps the displayed text.
-            gobjEJBDocumento.captpermisoentrada(0).puertoregistro = CStr(txtpuertoregistro.Value)
+            gobjEJBDocumento.captpermisoentrada(0).puertoregistro = txtpuertoregistro.Value
             gobjEJBDocumento.captpermisoentrada(0).nidtipobuque = New ClsTiposBuques
-            gobjEJBDocumento.captpermisoentrada(0).nidtipobuque.tipo_buq = CStr(txtTipodeBuque.Value)
-            gobjEJBDocumento.captpermisoentrada(0).nidtipobuque.descripcion = CStr(txtTipodeBuque.Text)
+            gobjEJBDocumento.captpermisoentrada(0).nidtipobuque.tipo_buq = txtTipodeBuque.Value
+            gobjEJBDocumento.captpermisoentrada(0).nidtipobuque.descripcion = txtTipodeBuque.Text
 
             gobjEJBDocumento.captpermisoentrada(0).facturarNombre = txtFac.Text
             gobjEJBDocumento.captpermisoentrada(0).rfc = txtRfc.Text
@@ -200,7 +197,6 @@ Partial Public Class documentoCapitaniaPermisoEntrada
             Dim objValidaUsuario As New ClsValidaUsuario
             Dim strRes As String = ""
             Dim objEncriptado As New ClsCifrado
-            Dim StrCifrado As String = ""
 
             Try
                 ' Company and user ids come from PAR_ValidaUsuario and go with the request as the
@@ -212,8 +208,7 @@ Partial Public Class documentoCapitaniaPermisoEntrada
                         ' The document nid is what gets encrypted, with the key held in
                         ' PAR_ControlMensajes.CifradoDocumento; the service receives it together
                         ' with the company and user ids.
-                        StrCifrado = gobjEJBDocumento.nid
-                        objEncriptado.PCifrado = MdlGeneralesEX.mdlGenerales.Encriptado(PAR_ControlMensajes.CifradoDocumento, StrCifrado)
+                        objEncriptado.PCifrado = MdlGeneralesEX.mdlGenerales.Encriptado(PAR_ControlMensajes.CifradoDocumento, gobjEJBDocumento.nid)
 
                         ' Set just before the call so the permit carries the same nid that was
                         ' encrypted above.
@@ -223,7 +218,6 @@ Partial Public Class documentoCapitaniaPermisoEntrada
                         ' stays empty.
                         strRes = WS_WSEDIV2ControlEJB.captPermisoEntradaDocumento(gobjEJBDocumento.captpermisoentrada(0), "U", objValidaUsuario, objEncriptado)
                         If UcArchivos1.Cuantos > 0 Then
-                            Indice = 0
                             For Indice = 0 To UcArchivos1.Cuantos - 1
                                 ' One call per attached file, passing its description as both the
                                 ' name and the description to store.
