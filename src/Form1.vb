@@ -161,7 +161,7 @@ Public Class Form1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim x As New documentoCapitaniaPermisoEntrada
-        x.Init(100, 30, 1, 0, Nothing, 0)
+        x.Init(mdlGenerales.enumEstadoDeDocumento.CONSULTA_MODIFICACION_REPORTES, mdlGenerales.enumTipoDocumento.CAPITANIA_PERMISO_ENTRADA, mdlGenerales.enumRolesUsuario.TRANSPORTISTA, 0, Nothing, mdlGenerales.enumAccionesDeDocumento.SOLO_MOSTRAR)
         x.Show()
     End Sub
     Private Sub validaPermisos(ByVal pTotal As Integer, ByVal clase As WSEDIV2Control.ValidaUsuario)
@@ -171,7 +171,7 @@ Public Class Form1
         Dim x As New documentoCapitaniaPermisoEntrada
         ' Me.ParentForm is Nothing while Form1 is top-level, so Init receives Nothing here unless
         ' this form is hosted in another form.
-        x.Init(2, 6, 1, 7506, Me.ParentForm, 0)
+        x.Init(mdlGenerales.enumEstadoDeDocumento.DOCUMENTO_PRECARGADO, 6, mdlGenerales.enumRolesUsuario.TRANSPORTISTA, 7506, Me.ParentForm, mdlGenerales.enumAccionesDeDocumento.SOLO_MOSTRAR)
         x.Show()
     End Sub
 End Class

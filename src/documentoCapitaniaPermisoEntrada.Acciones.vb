@@ -213,7 +213,7 @@ Partial Public Class documentoCapitaniaPermisoEntrada
     Public Sub Nuevo()
         ' The current document is replaced only after the permission check, so a denied user
         ' keeps the document on screen.
-        If mdlGenerales.validaPermisoDeCreacion(30) Then
+        If mdlGenerales.validaPermisoDeCreacion(mdlGenerales.enumTipoDocumento.CAPITANIA_PERMISO_ENTRADA) Then
             gobjEJBDocumento = New MdlGeneralesEX.WSEDIV2ControlEJB.ClsDocumento
             ' The new document takes the user's company before habilitarDeshabilitarCaptura runs.
             ' That method compares the two, so capture is enabled.

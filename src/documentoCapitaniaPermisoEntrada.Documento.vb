@@ -298,7 +298,7 @@ Partial Public Class documentoCapitaniaPermisoEntrada
     End Sub
     Private Sub documentoCapitaniaPermisoEntrada_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' CrearDocumento copies this value into the document type.
-        gTipoDocumento = 30
+        gTipoDocumento = enumTipoDocumento.CAPITANIA_PERMISO_ENTRADA
 
     End Sub
 

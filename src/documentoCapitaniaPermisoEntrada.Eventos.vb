@@ -84,13 +84,13 @@ Partial Public Class documentoCapitaniaPermisoEntrada
 
     ''' <summary>
     ''' Opens the attached file only when txtArchivo holds a path. The mode is "L" unless the
-    ''' document's nidestado_documento is 4, in which case it is "E".
+    ''' document's nidestado_documento is APROBADO, in which case it is "E".
     ''' </summary>
     Private Sub btnverpago_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnverpago.Click
         Dim modoAbrir As String = "L"
         Try
             If txtArchivo.Text.Length > 0 Then
-                If (gobjEJBDocumento.nidestado_documento = 4) Then modoAbrir = "E"
+                If (gobjEJBDocumento.nidestado_documento = enumEstadoDeDocumento.APROBADO) Then modoAbrir = "E"
                 ' The last argument links the file to this permit. With a first captpermisoentrada
                 ' nid of 15 it is "CAP|PE|15". This needs captpermisoentrada to have at least one
                 ' element.
