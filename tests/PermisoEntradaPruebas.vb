@@ -169,7 +169,7 @@ Public Class PermisoEntradaPruebas
         GrabarPermiso()
         Dim lista As New Padre
         Dim f As New documentoCapitaniaPermisoEntrada
-        f.Init(2, 30, 1, 7506, lista)
+        f.Init(enumEstadoDeDocumento.DOCUMENTO_PRECARGADO, enumTipoDocumento.CAPITANIA_PERMISO_ENTRADA, enumRolesUsuario.TRANSPORTISTA, 7506, lista)
         f.Show()
         Pulsar(f.BarraSuperior1.tlbarBtnCerrar)
         Assert.IsTrue(f.IsDisposed)
@@ -178,13 +178,13 @@ Public Class PermisoEntradaPruebas
 
     <Test> Public Sub Init_EjecutaLaAccionInicial()
         Dim f As New documentoCapitaniaPermisoEntrada
-        f.Init(100, 30, 1, 0, Nothing, enumAccionesDeDocumento.NUEVO)
+        f.Init(enumEstadoDeDocumento.CONSULTA_MODIFICACION_REPORTES, enumTipoDocumento.CAPITANIA_PERMISO_ENTRADA, enumRolesUsuario.TRANSPORTISTA, 0, Nothing, enumAccionesDeDocumento.NUEVO)
         Assert.AreEqual("Nuevo", f.txtEstado.Text)
         Assert.IsTrue(f.txtCapitan.Enabled)
         f.Dispose()
         GrabarPermiso()
         f = New documentoCapitaniaPermisoEntrada
-        f.Init(2, 30, 1, 7506, Nothing, enumAccionesDeDocumento.RECHAZAR)
+        f.Init(enumEstadoDeDocumento.DOCUMENTO_PRECARGADO, enumTipoDocumento.CAPITANIA_PERMISO_ENTRADA, enumRolesUsuario.TRANSPORTISTA, 7506, Nothing, enumAccionesDeDocumento.RECHAZAR)
         Assert.AreEqual(CInt(enumEstadoDeDocumento.DOCUMENTO_RECHAZADO), Almacenado("7506").nidestado_documento)
     End Sub
 

@@ -44,7 +44,7 @@ Public Class PermisoEntradaReglas
         api.Close()
         WS_WSEDIV2ControlEJB.DocumentoCambiaEstado("7506", enumEstadoDeDocumento.APROBADO, "640")
         Dim aprobado As New documentoCapitaniaPermisoEntrada
-        aprobado.Init(enumEstadoDeDocumento.APROBADO, 30, 1, 7506)
+        aprobado.Init(enumEstadoDeDocumento.APROBADO, enumTipoDocumento.CAPITANIA_PERMISO_ENTRADA, enumRolesUsuario.TRANSPORTISTA, 7506)
         Assert.IsFalse(aprobado.txtCapitan.Enabled)
         Assert.IsFalse(aprobado.txtRef.Enabled)
         Assert.IsTrue(aprobado.BarraSuperior1.tlbarBtnImpresion.Enabled)
@@ -76,7 +76,7 @@ Public Class PermisoEntradaReglas
 
     <Test> Public Sub ObtenerDocumento_QueElServicioNoTieneMuestraElError()
         Dim f As New documentoCapitaniaPermisoEntrada
-        f.Init(enumEstadoDeDocumento.DOCUMENTO_PRECARGADO, 30, 1, 9999)
+        f.Init(enumEstadoDeDocumento.DOCUMENTO_PRECARGADO, enumTipoDocumento.CAPITANIA_PERMISO_ENTRADA, enumRolesUsuario.TRANSPORTISTA, 9999)
         CollectionAssert.Contains(Mensajes, "No existe el documento 9999")
         Assert.AreEqual("", f.txtCodigo.Text)
     End Sub
